@@ -1,0 +1,7 @@
+''' <summary>
+''' テキストボックス
+''' </summary>
+Public Class ControlTextBox
+    Inherits TextBox
+
+End Class
