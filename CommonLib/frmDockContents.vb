@@ -18,6 +18,9 @@ Public Class frmDockContents
     ''' </summary>
     Public Overloads Sub Show(owner As frmOwner, dockPanel As DockPanel, dockState As DockState)
         Me.OwnerFormWindow = owner
+        ' A docked pane takes the size of its dock area (under Mono an AutoSize form lays out its
+        ' docked controls at its preferred size instead).
+        Me.AutoSize = False
         MyBase.Show(dockPanel, dockState)
     End Sub
 
