@@ -9,6 +9,8 @@ Public Class frmOwner
 
     Public Sub New()
         mobjStatusStrip.Items.Add(mobjStatusLabel)
+        ' Keeps its height while the message is empty.
+        mobjStatusStrip.MinimumSize = New Size(0, 22)
         Me.Controls.Add(mobjStatusStrip)
     End Sub
 
