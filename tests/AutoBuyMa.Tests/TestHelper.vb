@@ -8,12 +8,13 @@ Imports Mono.Data.Sqlite
 ''' </summary>
 Friend Module TestHelper
 
-    Friend ReadOnly DataBaseFile As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", "DataBase", "autobuyma.db3")
+    Friend ReadOnly DataFolder As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data")
+    Friend ReadOnly DataBaseFile As String = Path.Combine(DataFolder, "DataBase", "autobuyma.db3")
 
     ''' <summary>Shows a new main window (its Load sets up the database), optionally on a fresh Data folder.</summary>
     Friend Function StartMain(Optional blnFresh As Boolean = False) As frmMain
-        If blnFresh AndAlso Directory.Exists(Path.GetDirectoryName(Path.GetDirectoryName(DataBaseFile))) Then
-            Directory.Delete(Path.GetDirectoryName(Path.GetDirectoryName(DataBaseFile)), True)
+        If blnFresh AndAlso Directory.Exists(DataFolder) Then
+            Directory.Delete(DataFolder, True)
         End If
         Dim frm As New frmMain
         frm.Show()
