@@ -17,10 +17,11 @@ Public Class CalssDBVersionUp
         Dim blnInSection As Boolean = False
         gdllLite.Sql = ""
         For Each strLine As String In File.ReadAllLines(strFile)
-            If strLine.Trim.StartsWith("[") Then
-                blnInSection = (strLine.Trim = "[" & intStep.ToString & "]")
+            Dim strTrim As String = strLine.Trim
+            If strTrim.StartsWith("[") Then
+                blnInSection = (strTrim = "[" & intStep.ToString & "]")
                 blnFound = blnFound OrElse blnInSection
-            ElseIf blnInSection AndAlso strLine.Trim <> "" Then
+            ElseIf blnInSection AndAlso strTrim <> "" Then
                 gdllLite.Sql = strLine
             End If
         Next

@@ -6,10 +6,7 @@ Public Class ClassJalberiaWaite
     Private mfrmWait As Form
     Private mlblMessage As Label
 
-    Public Property Message As String
-        Get
-            Return If(mlblMessage Is Nothing, "", mlblMessage.Text)
-        End Get
+    Public WriteOnly Property Message As String
         Set(value As String)
             If mfrmWait Is Nothing Then
                 mlblMessage = New Label With {.Dock = DockStyle.Fill, .TextAlign = ContentAlignment.MiddleCenter}
