@@ -56,6 +56,7 @@ Public Class frmMain
             Next lngCnt
             Return 0
         Catch ex As Exception
+            gdllJalberia.ShowMessage("データベース初期化中", ex)
             Return -1
         End Try
     End Function
@@ -71,7 +72,7 @@ Public Class frmMain
             'キーを開く
             Dim rkB As RegistryKey = Registry.CurrentUser.OpenSubKey(keyStr, False)
             If rkB Is Nothing = True Then
-                Return -1
+                rkB = Registry.CurrentUser.CreateSubKey(keyStr)
             End If
             Dim i As Integer = CInt(rkB.GetValue(appName))
             rkB.Close()
@@ -82,7 +83,7 @@ Public Class frmMain
 
             Dim rk As RegistryKey = Registry.CurrentUser.OpenSubKey(keyStr, Microsoft.Win32.RegistryKeyPermissionCheck.ReadWriteSubTree, System.Security.AccessControl.RegistryRights.FullControl)
 
-            rk.SetValue(appName, 1100)
+            rk.SetValue(appName, 11000)
             rk.Close()
             Return 0
 
@@ -98,7 +99,9 @@ Public Class frmMain
         'データベース設定
         gdllLite = New ClassDBSQLite
         ' gdllLite must exist before this call, which uses it.
-        pfInitiailizeDataBase()
+        If pfInitiailizeDataBase() <> 0 Then
+            Me.statusMessage = "データベースを初期化できませんでした。"
+        End If
         '色設定
         Call dockMain.InitializeColor(Me)
     End Sub

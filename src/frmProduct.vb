@@ -7,7 +7,9 @@ Public Class frmProduct
     ''' 初期処理
     ''' </summary>
     Public Overrides Function InitializeControls() As Integer
-        pfInitiaizeGrid()
+        If pfInitiaizeGrid() <> 0 Then
+            Me.OwnerFormWindow.statusMessage = "マスタを読み込めませんでした。"
+        End If
         Return MyBase.InitializeControls()
     End Function
 

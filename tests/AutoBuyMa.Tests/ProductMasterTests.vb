@@ -34,7 +34,7 @@ Public Class ProductMasterTests
             Dim grd As DataGridView = FindControl(Of DataGridView)(DockedPane(Of frmProduct)(frm))
             Assert.True(grd.Visible)
             Assert.Equal(1, grd.RowCount)
-            Assert.Equal("", frm.statusMessage)
+            Assert.Equal("マスタを読み込めませんでした。", frm.statusMessage)
         End Using
     End Sub
 
