@@ -106,7 +106,7 @@ Public Class frmMain
         Call dockMain.InitializeColor(Me)
     End Sub
 
-    Private Sub ToolStripButton1_Click(sender As Object, e As EventArgs) Handles tsbAutoBuyma.Click
+    Private Sub tsbAutoBuyma_Click(sender As Object, e As EventArgs) Handles tsbAutoBuyma.Click
         ' Each click opens a new pane, even if one is already open.
         Dim objFrmFream As New frmAutoBuymaFream
         objFrmFream.Show(Me, dockMain, DockState.Document)
@@ -114,8 +114,8 @@ Public Class frmMain
 
 
     Private Sub tsbProdcut_Click(sender As Object, e As EventArgs) Handles tsbProdcut.Click
-        Dim objFrmFream As New frmProduct
-        objFrmFream.Show(Me, dockMain, DockState.Document)
+        Dim objFrmProduct As New frmProduct
+        objFrmProduct.Show(Me, dockMain, DockState.Document)
     End Sub
 
 End Class
