@@ -12,13 +12,13 @@ Public Class frmAutoBuymaFream
     ''' docked into it.
     ''' </summary>
     Private Sub frmAutoBuymaFream_Shown(sender As Object, e As EventArgs) Handles Me.Shown
-        Dim ShowDialog As New frmConsole
+        Dim objFrmConsole As New frmConsole
         ' Auto-hide keeps the console collapsed at the bottom edge.
-        ShowDialog.Show(Me.OwnerFormWindow, Me.dockMain, WeifenLuo.WinFormsUI.Docking.DockState.DockBottomAutoHide)
+        objFrmConsole.Show(Me.OwnerFormWindow, Me.dockMain, WeifenLuo.WinFormsUI.Docking.DockState.DockBottomAutoHide)
 
-        Dim ShowDialog1 As New frmAutoBuyma
-        ShowDialog1.Show(Me.OwnerFormWindow, Me.dockMain, WeifenLuo.WinFormsUI.Docking.DockState.Document)
-        ShowDialog1.Uri = "https://www.buyma.com/login/"
+        Dim objFrmAutoBuyma As New frmAutoBuyma
+        objFrmAutoBuyma.Show(Me.OwnerFormWindow, Me.dockMain, WeifenLuo.WinFormsUI.Docking.DockState.Document)
+        objFrmAutoBuyma.Uri = "https://www.buyma.com/login/"
 
     End Sub
 
